@@ -22,7 +22,17 @@ Partial Class frmMain
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.btnAdd = New System.Windows.Forms.Button
         Me.btnGPL = New System.Windows.Forms.Button
+        Me.lvlstFile = New System.Windows.Forms.ListView
+        Me.chName = New System.Windows.Forms.ColumnHeader
+        Me.chFilePath = New System.Windows.Forms.ColumnHeader
+        Me.chLength = New System.Windows.Forms.ColumnHeader
+        Me.chSampleRate = New System.Windows.Forms.ColumnHeader
+        Me.chBitsPerSample = New System.Windows.Forms.ColumnHeader
+        Me.chChannels = New System.Windows.Forms.ColumnHeader
+        Me.chBitRate = New System.Windows.Forms.ColumnHeader
+        Me.dlgOpen = New System.Windows.Forms.OpenFileDialog
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
@@ -33,6 +43,18 @@ Partial Class frmMain
         Me.txtSavePath = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
+        'btnAdd
+        '
+        Me.btnAdd.Image = Global.Batch_MLP_Encoder.My.Resources.Resources.AudioCD
+        Me.btnAdd.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnAdd.Location = New System.Drawing.Point(12, 12)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(110, 40)
+        Me.btnAdd.TabIndex = 0
+        Me.btnAdd.Text = "添加文件(&A)"
+        Me.btnAdd.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnAdd.UseVisualStyleBackColor = True
+        '
         'btnGPL
         '
         Me.btnGPL.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -42,6 +64,60 @@ Partial Class frmMain
         Me.btnGPL.TabIndex = 2
         Me.btnGPL.Text = "许可协议(&G)"
         Me.btnGPL.UseVisualStyleBackColor = True
+        '
+        'lvlstFile
+        '
+        Me.lvlstFile.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lvlstFile.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.chName, Me.chFilePath, Me.chLength, Me.chSampleRate, Me.chBitsPerSample, Me.chChannels, Me.chBitRate})
+        Me.lvlstFile.FullRowSelect = True
+        Me.lvlstFile.Location = New System.Drawing.Point(12, 58)
+        Me.lvlstFile.Name = "lvlstFile"
+        Me.lvlstFile.ShowItemToolTips = True
+        Me.lvlstFile.Size = New System.Drawing.Size(616, 197)
+        Me.lvlstFile.TabIndex = 3
+        Me.lvlstFile.UseCompatibleStateImageBehavior = False
+        Me.lvlstFile.View = System.Windows.Forms.View.Details
+        '
+        'chName
+        '
+        Me.chName.Text = "文件名"
+        Me.chName.Width = 80
+        '
+        'chFilePath
+        '
+        Me.chFilePath.Text = "文件路径"
+        Me.chFilePath.Width = 170
+        '
+        'chLength
+        '
+        Me.chLength.Text = "持续时间(秒)"
+        Me.chLength.Width = 80
+        '
+        'chSampleRate
+        '
+        Me.chSampleRate.Text = "采样率(Hz)"
+        Me.chSampleRate.Width = 70
+        '
+        'chBitsPerSample
+        '
+        Me.chBitsPerSample.Text = "采样精度(Bit)"
+        Me.chBitsPerSample.Width = 80
+        '
+        'chChannels
+        '
+        Me.chChannels.Text = "声道数"
+        Me.chChannels.Width = 50
+        '
+        'chBitRate
+        '
+        Me.chBitRate.Text = "比特率(Kbps)"
+        Me.chBitRate.Width = 80
+        '
+        'dlgOpen
+        '
+        Me.dlgOpen.Multiselect = True
         '
         'Label1
         '
@@ -140,7 +216,9 @@ Partial Class frmMain
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtMlpEncoderPath)
         Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lvlstFile)
         Me.Controls.Add(Me.btnGPL)
+        Me.Controls.Add(Me.btnAdd)
         Me.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MinimumSize = New System.Drawing.Size(500, 300)
@@ -151,7 +229,17 @@ Partial Class frmMain
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
     Friend WithEvents btnGPL As System.Windows.Forms.Button
+    Friend WithEvents lvlstFile As System.Windows.Forms.ListView
+    Friend WithEvents chName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chFilePath As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chLength As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chSampleRate As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chBitsPerSample As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chChannels As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chBitRate As System.Windows.Forms.ColumnHeader
+    Friend WithEvents dlgOpen As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label

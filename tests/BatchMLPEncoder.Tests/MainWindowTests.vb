@@ -13,7 +13,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub LicenceButtonShowsTheNotice()
         Dim Notice As String = Nothing
-        OnNextShown(Forms.frmGPL, Sub()
+        Answer(Forms.frmGPL, Sub()
                                       Notice = Forms.frmGPL.txtGPL.Text
                                       Forms.frmGPL.btnOK.PerformClick()
                                   End Sub)
