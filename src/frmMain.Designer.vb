@@ -23,6 +23,7 @@ Partial Class frmMain
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.btnAdd = New System.Windows.Forms.Button
+        Me.btnEncode = New System.Windows.Forms.Button
         Me.btnGPL = New System.Windows.Forms.Button
         Me.lvlstFile = New System.Windows.Forms.ListView
         Me.chName = New System.Windows.Forms.ColumnHeader
@@ -54,6 +55,18 @@ Partial Class frmMain
         Me.btnAdd.Text = "添加文件(&A)"
         Me.btnAdd.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnAdd.UseVisualStyleBackColor = True
+        '
+        'btnEncode
+        '
+        Me.btnEncode.Image = Global.Batch_MLP_Encoder.My.Resources.Resources.BurnCD
+        Me.btnEncode.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.btnEncode.Location = New System.Drawing.Point(128, 12)
+        Me.btnEncode.Name = "btnEncode"
+        Me.btnEncode.Size = New System.Drawing.Size(110, 40)
+        Me.btnEncode.TabIndex = 1
+        Me.btnEncode.Text = "开始编码(&E)"
+        Me.btnEncode.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnEncode.UseVisualStyleBackColor = True
         '
         'btnGPL
         '
@@ -218,6 +231,7 @@ Partial Class frmMain
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lvlstFile)
         Me.Controls.Add(Me.btnGPL)
+        Me.Controls.Add(Me.btnEncode)
         Me.Controls.Add(Me.btnAdd)
         Me.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
@@ -230,6 +244,7 @@ Partial Class frmMain
 
     End Sub
     Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents btnEncode As System.Windows.Forms.Button
     Friend WithEvents btnGPL As System.Windows.Forms.Button
     Friend WithEvents lvlstFile As System.Windows.Forms.ListView
     Friend WithEvents chName As System.Windows.Forms.ColumnHeader

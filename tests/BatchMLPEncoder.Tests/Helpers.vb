@@ -28,6 +28,11 @@ Module Helpers
         Return Path
     End Function
 
+    ''' <summary>The path of a stand-in in stubs/, from the tests' bin/Debug/net48 folder.</summary>
+    Function Stub(ByVal Name As String) As String
+        Return IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs", Name))
+    End Function
+
     Function NewFolder() As String
         Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
     End Function
