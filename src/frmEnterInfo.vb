@@ -2,12 +2,16 @@ Public Class frmEnterInfo
 
     Private Sub txtTextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChannels.TextChanged, txtBitsPerSample.TextChanged, txtBitRate.TextChanged, txtLength.TextChanged, txtSampleRate.TextChanged
         If IsNumeric(txtBitRate.Text) And IsNumeric(txtBitsPerSample.Text) And IsNumeric(txtChannels.Text) And IsNumeric(txtLength.Text) And IsNumeric(txtSampleRate.Text) Then
-            ' Only Length may be fractional; CInt rounds the rest, so "0.4" counts as zero.
-            If CInt(txtBitRate.Text) > 0 And CInt(txtBitsPerSample.Text) > 0 And CInt(txtChannels.Text) > 0 And CDbl(txtLength.Text) > 0 And CInt(txtSampleRate.Text) > 0 Then
-                btnOK.Enabled = True
-            Else
+            ' Only Length may be fractional; CInt rounds the rest, so "0.4" counts as zero, and a number too big for Integer disables OK.
+            Try
+                If CInt(txtBitRate.Text) > 0 And CInt(txtBitsPerSample.Text) > 0 And CInt(txtChannels.Text) > 0 And CDbl(txtLength.Text) > 0 And CInt(txtSampleRate.Text) > 0 Then
+                    btnOK.Enabled = True
+                Else
+                    btnOK.Enabled = False
+                End If
+            Catch ex As OverflowException
                 btnOK.Enabled = False
-            End If
+            End Try
         Else
             btnOK.Enabled = False
         End If

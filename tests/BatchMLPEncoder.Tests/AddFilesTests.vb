@@ -72,6 +72,8 @@ Public Class AddFilesTests
             Assert.False(Dialog.btnOK.Enabled)
             Dialog.txtBitRate.Text = "128" : Dialog.txtChannels.Text = "two"
             Assert.False(Dialog.btnOK.Enabled)
+            Dialog.txtChannels.Text = "1" : Dialog.txtSampleRate.Text = "4800000000"
+            Assert.False(Dialog.btnOK.Enabled)
         End Using
     End Sub
 
