@@ -36,7 +36,7 @@ Public Class frmEnterInfo
     Private Sub frmEnterInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Focuses and selects the first box, in this order, whose text is exactly "0"; a Length of
         ' 0.0 also shows as "0".
-        Select Case CStr(0)
+        Select Case "0"
             Case txtBitRate.Text
                 txtBitRate.Select()
                 txtBitRate.SelectAll()
